@@ -551,7 +551,7 @@ Partial Class APMeasures
         '
         Me.XrPicIsImplemented.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Right) _
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
-        Me.XrPicIsImplemented.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Image", Nothing, "RiskScenarios.ScenarioDeficiencies.DeficiencyMeasures.IsImplemented")})
+        Me.XrPicIsImplemented.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Tag", Nothing, "RiskScenarios.ScenarioDeficiencies.DeficiencyMeasures.IsImplemented")})
         resources.ApplyResources(Me.XrPicIsImplemented, "XrPicIsImplemented")
         Me.XrPicIsImplemented.Image = CType(resources.GetObject("XrPicIsImplemented.Image"), System.Drawing.Image)
         Me.XrPicIsImplemented.Name = "XrPicIsImplemented"

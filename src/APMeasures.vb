@@ -21,12 +21,18 @@ Public Class APMeasures
         End If
     End Sub
 
+    ' The designer's image, kept so that an implemented row printed after a "-" row shows it again.
+    Private isImplementedImage As Image
+
     Private Sub XrPicIsImplemented_PrintOnPage(sender As Object, e As PrintOnPageEventArgs) Handles XrPicIsImplemented.PrintOnPage
         Dim pic As XRPictureBox = DirectCast(sender, XRPictureBox)
 
         ' No tag or a "-" tag prints the box without an image.
+        If isImplementedImage Is Nothing Then isImplementedImage = pic.Image
         If pic.Tag Is Nothing OrElse pic.Tag = "-" Then
             pic.Image = Nothing
+        Else
+            pic.Image = isImplementedImage
         End If
     End Sub
 End Class

@@ -8,6 +8,9 @@ Public Class APRiskCosts
         ' Text already carries the "{0:n}" format, so a leading minus means a negative amount.
         If Not cell.Text Is Nothing AndAlso cell.Text.ToString.StartsWith("-") Then
             cell.ForeColor = System.Drawing.Color.Red
+        Else
+            ' Reset per row, or red from a negative row would stay on later rows.
+            cell.ForeColor = System.Drawing.Color.Black
         End If
     End Sub
 

@@ -300,6 +300,7 @@ Partial Public Class dsScenarioList
     Private Sub InitClass()
         Me.DataSetName = "dsScenarioList"
         Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/dsScenarioList.xsd"
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableRiskScenarios = New RiskScenariosDataTable(false)
@@ -421,6 +422,21 @@ Partial Public Class dsScenarioList
     Private Sub InitExpressions()
         Me.RiskScenarios.RiskValueColumn.Expression = "ProbabilityValue*ConsequenceValue"
     End Sub
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub RiskScenariosRowChangeEventHandler(ByVal sender As Object, ByVal e As RiskScenariosRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub RiskAssessmentSourcesRowChangeEventHandler(ByVal sender As Object, ByVal e As RiskAssessmentSourcesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub ConsequencesRowChangeEventHandler(ByVal sender As Object, ByVal e As ConsequencesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub SSTRRowChangeEventHandler(ByVal sender As Object, ByVal e As SSTRRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub SRESRowChangeEventHandler(ByVal sender As Object, ByVal e As SRESRowChangeEvent)
     
     '''<summary>
     '''Represents the strongly named DataTable class.
