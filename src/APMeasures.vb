@@ -27,7 +27,7 @@ Public Class APMeasures
     Private Sub XrPicIsImplemented_PrintOnPage(sender As Object, e As PrintOnPageEventArgs) Handles XrPicIsImplemented.PrintOnPage
         Dim pic As XRPictureBox = DirectCast(sender, XRPictureBox)
 
-        ' No tag or a "-" tag prints the box without an image.
+        ' No tag or a "-" tag prints the box without an image; other rows print the designer's image.
         If isImplementedImage Is Nothing Then isImplementedImage = pic.Image
         If pic.Tag Is Nothing OrElse pic.Tag = "-" Then
             pic.Image = Nothing
