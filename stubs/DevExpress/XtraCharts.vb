@@ -207,11 +207,9 @@ Namespace DevExpress.XtraCharts
     Public Class PaletteEntry
         Public Sub New(color As Color, color2 As Color)
             Me.Color = color
-            Me.Color2 = color2
         End Sub
 
         Public ReadOnly Property Color As Color
-        Public ReadOnly Property Color2 As Color
     End Class
 
     Public Class Palette
