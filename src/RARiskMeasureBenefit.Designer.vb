@@ -137,7 +137,7 @@ Partial Class RARiskMeasureBenefit
         Me.Detail1.KeepTogetherWithDetailReports = True
         Me.Detail1.MultiColumn.ColumnCount = 2
         Me.Detail1.Name = "Detail1"
-        Me.Detail1.SortFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("ScenarioDeficiencies.DeficiencyDescription", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
+        Me.Detail1.SortFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("DeficiencyDescription", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
         '
         'XrTableDeficiencyHeader
         '
