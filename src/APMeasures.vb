@@ -13,7 +13,7 @@ Public Class APMeasures
         Dim cell As XRTableCell = DirectCast(sender, XRTableCell)
 
         ' Tests the formatted text; caption cells share this handler too.
-        If cell.Text IsNot Nothing AndAlso cell.Text.ToString.StartsWith("-") Then
+        If cell.Text IsNot Nothing AndAlso cell.Text.StartsWith("-") Then
             cell.ForeColor = Color.Red
         Else
             ' Reset per row, or red from a negative row would stay on later rows.
